@@ -252,7 +252,49 @@ Partial Public Class Stools
 
     End Sub
 
+    Private Sub downloadconcluido(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        TimeFileCopy.Stop()
+        PanelGen.Visible = False
+        If e.Error IsNot Nothing Then
+            MsgBox("ERROR: " & e.Error.Message & vbCrLf & "Por favor, tente novamente mais tarde!", MsgBoxStyle.Exclamation, Nothing)
+        Else
+            MsgBox("Download concluído! Arquivo salvo em: " & Gentext2.Text, MsgBoxStyle.Information, Nothing)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A code of NuGer.Value characters drawn from the sets that G1 (A-Z), G2 (a-z) and G3 (0-9)
+    ''' select.
+    ''' </summary>
+    Private Function GenerateCode() As String
+        Static gerador As New Random
+        strinputstring = ""
+        If G1.Checked Then strinputstring &= "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+        If G2.Checked Then strinputstring &= "abcdefghijklmnopqrstuvwxyz"
+        If G3.Checked Then strinputstring &= "0123456789"
+        intLength = strinputstring.Length
+        intnamelength = NuGer.Value
+        strname = ""
+        For intstep = 1 To intnamelength
+            intred = gerador.Next(0, intLength)
+            strname &= strinputstring.Substring(intred, 1)
+        Next
+        Return strname
+    End Function
+
     'Gerenciador de tarefas
+    ''' <summary>
+    ''' Fills path(1) to path(4), the folders the quick scan reads, and reloads the task list:
+    ''' Timer4 fills the emptied list.
+    ''' </summary>
+    Private Sub Stools_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        path(1) = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+        path(2) = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        path(3) = IO.Path.GetTempPath()
+        path(4) = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+        ListViewGerenciadorTarefa.Items.Clear()
+        Timer4.Start()
+    End Sub
     Private Sub AtualizarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AtualizarToolStripMenuItem.Click
         Try
             Timer4.Enabled = True

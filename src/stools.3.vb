@@ -198,6 +198,24 @@ Partial Public Class Stools
 
         End Try
     End Sub
+    Private Function mdsc(ByVal arquivo As String) As String
+        Return hashsc(New MD5CryptoServiceProvider, arquivo)
+    End Function
+    Private Function shsc(ByVal arquivo As String) As String
+        Return hashsc(New SHA1CryptoServiceProvider, arquivo)
+    End Function
+    ''' <summary>
+    ''' The file's hash as two uppercase hex digits per byte, like the scan's own loop.
+    ''' </summary>
+    Private Function hashsc(ByVal algoritmo As HashAlgorithm, ByVal arquivo As String) As String
+        Dim builder As New StringBuilder
+        Using stream As New FileStream(arquivo, FileMode.Open, FileAccess.Read, FileShare.Read, 8192)
+            For Each b As Byte In algoritmo.ComputeHash(stream)
+                builder.Append(String.Format("{0:X2}", b))
+            Next
+        End Using
+        Return builder.ToString
+    End Function
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         If ProgressBar1.Value = ProgressBar1.Maximum Then
             ' 481 is the same width the watched-folder scan sets when it finishes.
@@ -342,8 +360,9 @@ Partial Public Class Stools
         End Try
     End Sub
     ''' <summary>
-    ''' Rows are added only while the list is empty or its Text is empty. Otherwise the timer is
-    ''' stopped and stays off until something enables it again.
+    ''' Rows are added while the list was empty when this tick began, so one tick fills it with
+    ''' every process. On a filled list the timer is stopped and stays off until something
+    ''' enables it again.
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Dim tarefas As New Process
@@ -351,7 +370,7 @@ Partial Public Class Stools
         ' just created.
         Dim stm As Integer = 0
         For Each tarefas In Process.GetProcesses(My.Computer.Name)
-            If ListViewGerenciadorTarefa.Items.Count = 0 Or ListViewGerenciadorTarefa.Text = "" Then
+            If ListViewGerenciadorTarefa.Items.Count = 0 Or stm > 0 Then
                 Try
                     ListViewGerenciadorTarefa.Items.Add(tarefas.ProcessName)
                     ' Private memory is shown in KB. For example, 1,536,000 bytes / 1024 = 1500,

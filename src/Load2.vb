@@ -1,0 +1,3 @@
+Public Class Load2
+
+End Class
