@@ -304,6 +304,8 @@ Partial Public Class Stools
         End Try
 
         Dim prc As New Process
+        ' The list is filled anew, so row x is the one Items.Add just created.
+        ListViewGerenciadorTarefa.Items.Clear()
         Dim x As Integer = 0
 
         For Each prc In Process.GetProcesses(My.Computer.Name)
