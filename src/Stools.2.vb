@@ -29,10 +29,12 @@ Partial Public Class Stools
             If NetworkInterface.GetIsNetworkAvailable() = True Then
                 ' The call returns at once and the file arrives in the background; WebClient
                 ' raises its progress and completion events on the UI thread that started it, so
-                ' the handlers may update controls directly.
+                ' the handlers may update controls directly. The timer stops once the download has
+                ' started, so one click starts one download.
                 httpclient.DownloadFileAsync(New Uri(URL), savepath.ToString)
                 AddHandler httpclient.DownloadProgressChanged, AddressOf httpclient_DownloadProgressChanged
                 AddHandler httpclient.DownloadFileCompleted, AddressOf downloadconcluido
+                TimeFileCopy.Stop()
             Else
                 PanelGen.Visible = False
                 TimeFileCopy.Enabled = False
@@ -46,6 +48,9 @@ Partial Public Class Stools
             MsgBox("ERROR: " & ErrorToString.ToString & vbCrLf & "Por favor, tente novamente mais tarde!", MsgBoxStyle.Exclamation, Nothing)
         End Try
 
+    End Sub
+    Private Sub TimerNET_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerNET.Tick
+        DownGen1.Enabled = NetworkInterface.GetIsNetworkAvailable()
     End Sub
     Private Sub httpclient_DownloadProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
 
