@@ -198,6 +198,90 @@ Partial Public Class Stools
 
         End Try
     End Sub
+    ''' <summary>
+    ''' Button10 starts the quick scan and Button9 the full one: quickscan examines path(1) to
+    ''' path(4) and then hands on to Progbar, which counts by zzv.
+    ''' </summary>
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click, Button9.Click
+        If sender Is Button9 Then
+            zzv.Text = "Full"
+        Else
+            zzv.Text = "Quick"
+        End If
+        ProgressBar1.Value = 0
+        ProgressBar1.Maximum = 999999999
+        Labelc.Text = "0"
+        Labeld.Text = "0"
+        Labele.Text = "0"
+        LabelVaContagem.Text = "00:00"
+        GroupBox6.Text = "Iniciando..."
+        PictureBox4.Width = 10
+        hh = 0
+        mm = 0
+        ss = 0
+        Label16.Visible = False
+        Label15.Visible = False
+        Label6.Visible = True
+        Labele.Visible = True
+        Panel3.Visible = True
+        Crotime.Start()
+        TimeScan.Start()
+        Try
+            quickscan.RunWorkerAsync()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub TimeScan_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeScan.Tick
+        If quickscan.IsBusy = False And Progbar.IsBusy = False Then
+            TimeScan.Stop()
+            Crotime.Stop()
+            GroupBox6.Text = "Varredura Concluída."
+            PictureBox4.Width = 481
+        End If
+    End Sub
+    ''' <summary>
+    ''' Examines the chosen file now, and ScanPersonalizada examines it again whenever it changes.
+    ''' Label16 and Label15 take the place of Label6 and Labele.
+    ''' </summary>
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            xaz.Text = f.FileName
+            Label6.Visible = False
+            Labele.Visible = False
+            Label16.Visible = True
+            Label15.Visible = True
+            Panel3.Visible = True
+            ScanPersonalizada.Path = IO.Path.GetDirectoryName(f.FileName)
+            ScanPersonalizada.Filter = IO.Path.GetFileName(f.FileName)
+            ScanPersonalizada_Changed(ScanPersonalizada, New FileSystemEventArgs(WatcherChangeTypes.Changed, ScanPersonalizada.Path, ScanPersonalizada.Filter))
+        End If
+    End Sub
+    ''' <summary>
+    ''' ScanPersonalizada_Changed switches the watcher off after each examination; this arms it
+    ''' again.
+    ''' </summary>
+    Private Sub NotPause_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotPause.Tick
+        ScanPersonalizada.EnableRaisingEvents = True
+    End Sub
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        Panel3.Visible = False
+        Crotime.Stop()
+        TimeScan.Stop()
+    End Sub
+    ''' <summary>
+    ''' Deletes the selected threat's file and removes its entry; the watcher's entries end in a
+    ''' line break.
+    ''' </summary>
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        If ListBox1.SelectedItem IsNot Nothing Then
+            Try
+                My.Computer.FileSystem.DeleteFile(ListBox1.SelectedItem.ToString.Trim)
+                ListBox1.Items.Remove(ListBox1.SelectedItem)
+            Catch ex As Exception
+                MsgBox("ERROR: " & ErrorToString, MsgBoxStyle.Critical, Nothing)
+            End Try
+        End If
+    End Sub
     Private Function mdsc(ByVal arquivo As String) As String
         Return hashsc(New MD5CryptoServiceProvider, arquivo)
     End Function
@@ -391,7 +475,7 @@ Partial Public Class Stools
         Next
         ToolStripStatusLabelGerenciadorTarefa.Text = "TOTAL: " & ListViewGerenciadorTarefa.Items.Count
     End Sub
-    Private Sub Crotime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Crotime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Crotime.Tick
         ss = ss + 1
         Dim Hoursem0 As String
         Dim Minutessem0 As String
