@@ -73,7 +73,7 @@ Public Class ScanTests
             Assert.Equal("0", form.Label15.Text)
             Assert.Empty(form.ListBox1.Items)
             Pump(0.5)
-            IO.File.WriteAllText(file, "EICAR")
+            IO.File.AppendAllText(file, " EICAR")
             Assert.True(Pump(10, Function() form.Label15.Text = "1"))
             Assert.Equal(Color.Red, form.Label15.ForeColor)
             Assert.Equal(file & vbNewLine, Assert.Single(form.ListBox1.Items))
