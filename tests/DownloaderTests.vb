@@ -3,14 +3,6 @@ Imports System.Reflection
 Imports System.Text.RegularExpressions
 
 Public Class DownloaderTests
-    Private Shared Function OpenDownloader() As Stools
-        Dim form = OpenStools()
-        form.TabTools.SelectedTab = form.TabPage3
-        form.TabAC.SelectedTab = form.SU
-        Pump(0.5)
-        Return form
-    End Function
-
     ''' <summary>
     ''' Answers the folder dialog that Abrir opens with the folder given.
     ''' </summary>
@@ -57,7 +49,7 @@ Public Class DownloaderTests
 
     <Fact>
     Sub ChangingTheUrlDrawsACodeFromTheCheckedSets()
-        Using form = OpenDownloader()
+        Using form = OpenArquivoCopia("SU")
             form.GenText1.Text = "http://127.0.0.1/a.txt"
             Assert.Matches("^[A-Za-z0-9]{8}$", form.cod.Text)
             form.G2.Checked = False
@@ -71,7 +63,7 @@ Public Class DownloaderTests
 
     <Fact>
     Sub AbrirPutsTheChosenFolderAndCodeIntoThePathsAndCancelKeepsThem()
-        Using form = OpenDownloader()
+        Using form = OpenArquivoCopia("SU")
             form.GenText1.Text = "http://127.0.0.1/file.txt"
             Dim folder = IO.Path.GetTempPath().TrimEnd("/"c)
             ChooseFolder(form, folder)
@@ -107,7 +99,7 @@ Public Class DownloaderTests
         Dim content = New Byte(399999) {}
         Dim random As New Random(7)
         random.NextBytes(content)
-        Using form = OpenDownloader(), server = Serve(content)
+        Using form = OpenArquivoCopia("SU"), server = Serve(content)
             Dim messages = Download(form, server.Prefixes.Single() & "file.txt")
             Assert.Contains(form.Gentext2.Text, Assert.Single(messages))
             Assert.DoesNotContain("ERROR", messages(0))
@@ -118,7 +110,7 @@ Public Class DownloaderTests
 
     <Fact>
     Sub CopiarEDownloadReportsTheErrorOfAMissingFile()
-        Using form = OpenDownloader(), server = Serve(New Byte() {1})
+        Using form = OpenArquivoCopia("SU"), server = Serve(New Byte() {1})
             Dim messages = Download(form, server.Prefixes.Single() & "missing.txt")
             Assert.StartsWith("ERROR:", Assert.Single(messages))
             Assert.Contains("404", messages(0))
@@ -127,7 +119,7 @@ Public Class DownloaderTests
 
     <Fact>
     Sub CopiarEDownloadWithoutAFolderOnlyDrawsANewCode()
-        Using form = OpenDownloader()
+        Using form = OpenArquivoCopia("SU")
             form.GenText1.Text = "http://127.0.0.1/file.txt"
             Dim code = form.cod.Text
             form.DownGen1.PerformClick()
@@ -140,7 +132,7 @@ Public Class DownloaderTests
 
     <Fact>
     Sub TimerNETEnablesTheDownloadWhileANetworkIsUp()
-        Using form = OpenDownloader()
+        Using form = OpenArquivoCopia("SU")
             form.DownGen1.Enabled = False
             Assert.True(Pump(2, Function() form.DownGen1.Enabled))
         End Using

@@ -20,6 +20,18 @@ Module Helpers
     End Function
 
     ''' <summary>
+    ''' Opens Stools on the page of "Arquivo Cópia" whose tab is named (GDT or SU): a hidden
+    ''' button does nothing on PerformClick.
+    ''' </summary>
+    Function OpenArquivoCopia(ByVal tab As String) As Stools
+        Dim form = OpenStools()
+        form.TabTools.SelectedTab = form.TabPage3
+        form.TabAC.SelectedTab = form.TabAC.TabPages(tab)
+        Pump(0.5)
+        Return form
+    End Function
+
+    ''' <summary>
     ''' Pumps messages for up to the given seconds, or until the condition holds.
     ''' </summary>
     Function Pump(ByVal seconds As Double, Optional ByVal until As Func(Of Boolean) = Nothing) As Boolean

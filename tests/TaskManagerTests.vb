@@ -1,19 +1,11 @@
 Public Class TaskManagerTests
-    Private Shared Function OpenTaskManager() As Stools
-        Dim form = OpenStools()
-        form.TabTools.SelectedTab = form.TabPage3
-        form.TabAC.SelectedTab = form.GDT
-        Pump(0.5)
-        Return form
-    End Function
-
     Private Shared Function RowsOf(ByVal form As Stools, ByVal child As Process) As List(Of ListViewItem)
         Return form.ListViewGerenciadorTarefa.Items.Cast(Of ListViewItem).Where(Function(item) item.SubItems.Count = 5 AndAlso item.SubItems(4).Text = child.Id.ToString).ToList()
     End Function
 
     <Fact>
     Sub AtualizarListsEachProcessOnceWithItsIdInTheFifthColumn()
-        Using form = OpenTaskManager(), child = Process.Start("sleep", "300")
+        Using form = OpenArquivoCopia("GDT"), child = Process.Start("sleep", "300")
             Try
                 form.AtualizarToolStripMenuItem.PerformClick()
                 Dim rows = RowsOf(form, child)
@@ -30,7 +22,7 @@ Public Class TaskManagerTests
 
     <Fact>
     Sub FonteGivesTheListTheAcceptedFont()
-        Using form = OpenTaskManager()
+        Using form = OpenArquivoCopia("GDT")
             form.Fontgdtarefa.Font = New Font(FontFamily.GenericSansSerif, 16)
             Using AnswerDialogs(Sub(dialog) ClickButton(dialog, "OK"))
                 form.FonteToolStripMenuItem.PerformClick()
@@ -41,7 +33,7 @@ Public Class TaskManagerTests
 
     <Fact>
     Sub FecharAplicativoKillsTheSelectedProcessAndReloadsTheList()
-        Using child = Process.Start("sleep", "300"), form = OpenTaskManager()
+        Using child = Process.Start("sleep", "300"), form = OpenArquivoCopia("GDT")
             RowsOf(form, child).Single().Selected = True
             form.FecharAplicativoToolStripMenuItem.PerformClick()
             Assert.True(child.WaitForExit(5000))
@@ -52,7 +44,7 @@ Public Class TaskManagerTests
 
     <Fact>
     Sub FecharAplicativoOnAnEndedProcessShowsTheErrorAndGoesOn()
-        Using child = Process.Start("sleep", "300"), form = OpenTaskManager()
+        Using child = Process.Start("sleep", "300"), form = OpenArquivoCopia("GDT")
             RowsOf(form, child).Single().Selected = True
             child.Kill()
             child.WaitForExit()
@@ -67,7 +59,7 @@ Public Class TaskManagerTests
 
     <Fact>
     Sub LimparTudoEmptiesTheListForGood()
-        Using form = OpenTaskManager()
+        Using form = OpenArquivoCopia("GDT")
             form.LimparTudoToolStripMenuItem.PerformClick()
             Pump(1)
             Assert.Equal(0, form.ListViewGerenciadorTarefa.Items.Count)
