@@ -21,6 +21,7 @@ Partial Public Class Stools
                 Dim arquivos As String()
                 arquivos = Directory.GetFiles(path(i), "*", SearchOption.AllDirectories)
                 For Each arquivo As String In arquivos
+                    Me.Invoke(Sub()
                     Dim file As New FileInfo(arquivo)
                     Try
                         xaz.Text = file.FullName
@@ -184,6 +185,7 @@ Partial Public Class Stools
                         TextBox4.Text = shsc(file.FullName)
                     Catch ex As Exception
                     End Try
+                    End Sub)
                 Next
             Next
 

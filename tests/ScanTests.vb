@@ -42,7 +42,9 @@ Public Class ScanTests
     Sub QuickScanListsTheSignatureFilesAndCountsThem()
         Using form = OpenScans()
             Dim hits = {WriteFile("p1/a.txt", "an eicar test"), WriteFile("p2/b.bat", "del /s /q C:\"), WriteFile("p3/sub/c.reg", "[HKCU\Software]")}
-            Dim clean = WriteFile("p4/d.txt", "hello world")
+            For i = 1 To 200
+                WriteFile("p4/clean" & i & ".txt", "hello world")
+            Next
             form.Button10.PerformClick()
             Assert.True(form.Panel3.Visible)
             Assert.True(ScanEnds(form))
