@@ -13,8 +13,9 @@ Partial Public Class Stools
 
         Try
             ' Creating a folder that already exists does not throw; the empty catch only swallows
-            ' failures such as missing rights.
+            ' failures such as missing rights. Label7fc is the folder that the destination names.
             My.Computer.FileSystem.CreateDirectory("C:\mysoftware\")
+            My.Computer.FileSystem.CreateDirectory(Label7fc.Text)
         Catch ex As Exception
         End Try
         ' A malformed or relative address makes New Uri throw; the catch below then stops the
@@ -47,6 +48,7 @@ Partial Public Class Stools
             PanelGen.Visible = False
             MsgBox("ERROR: " & ErrorToString.ToString & vbCrLf & "Por favor, tente novamente mais tarde!", MsgBoxStyle.Exclamation, Nothing)
         End Try
+        wclient.Dispose()
 
     End Sub
     Private Sub TimerNET_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerNET.Tick
@@ -57,8 +59,9 @@ Partial Public Class Stools
         ' Shown in KB with two decimals, e.g. 1536000 bytes / 1024 = 1,500.00 KB.
         DownBaixado.Text = "Baixado: " & FormatNumber(e.BytesReceived / 1024, 2).ToString & " KB"
         DownTotal.Text = "Total:" & FormatNumber(e.TotalBytesToReceive / 1024, 2).ToString & " KB"
-        ' ProgressPercentage runs 0 to 100, which fits the bar's default range.
-        ProgressCopyGen.Value = e.ProgressPercentage
+        ' The bar is zeroed, then advanced by ProgressPercentage, which runs 0 to 100 and fits the
+        ' bar's default range.
+        ProgressCopyGen.Value = 0
         ProgressCopyGen.Increment(e.ProgressPercentage)
         LabelGenStatus.Text = e.ProgressPercentage.ToString & " %"
 
@@ -168,7 +171,7 @@ Partial Public Class Stools
                             PanelGen.Visible = True
                             TimeFileCopy.Start()
                             TimeFileCopy.Enabled = True
-                            Gentext2.Text = "http://" & Label7fc.Text & "\" & cod.Text & "\" & GenText1.Text
+                            Gentext2.Text = Label7fc.Text & "\" & cod.Text & IO.Path.GetExtension(GenText1.Text)
                         ElseIf GenText1.Text.Contains(".exe") Then
                             PanelGen.Visible = True
                             TimeFileCopy.Start()
@@ -258,6 +261,7 @@ Partial Public Class Stools
     End Sub
 
     Private Sub downloadconcluido(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        CType(sender, System.Net.WebClient).Dispose()
         TimeFileCopy.Stop()
         PanelGen.Visible = False
         If e.Error IsNot Nothing Then
@@ -326,13 +330,14 @@ Partial Public Class Stools
                 ListViewGerenciadorTarefa.Items.Item(x).SubItems.Add(FormatNumber(Math.Round(prc.PrivateMemorySize64 / 1024), 0))
                 ListViewGerenciadorTarefa.Items.Item(x).SubItems.Add(prc.Responding)
                 ' StartTime throws for processes the user cannot open; the catch leaves that row
-                ' without later columns and moves to the next process.
+                ' without later columns and moves x past it to the next process.
                 ListViewGerenciadorTarefa.Items.Item(x).SubItems.Add(prc.StartTime.ToString.Trim)
                 ' The Id must stay the fifth column (index 4);
                 ' FecharAplicativoToolStripMenuItem_Click reads it back from there.
                 ListViewGerenciadorTarefa.Items.Item(x).SubItems.Add(prc.Id)
                 x = x + 1
             Catch ex As Exception
+                x = ListViewGerenciadorTarefa.Items.Count
 
             End Try
         Next
@@ -376,8 +381,9 @@ Partial Public Class Stools
     Private Sub Progbar_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Progbar.DoWork
         Try
 
-            ' zzv must read exactly "Quick" or "Full"; any other text counts nothing.
-            If zzv.Text = "Quick" Then
+            ' zzv must read exactly "Quick" or "Full"; any other text counts nothing. Controls are
+            ' read and set through Me.Invoke, on the UI thread.
+            If Me.Invoke(Function() zzv.Text) = "Quick" Then
                 Dim i As Integer = 0
                 Dim totalF As Double = 0
 
@@ -386,12 +392,16 @@ Partial Public Class Stools
                 For i = 1 To 3
                     Dim di As New DirectoryInfo(path(i))
 
-                    ' The whole file list is built before counting starts; one unreadable
-                    ' subfolder makes GetFiles throw, and the outer catch then ends the entire
-                    ' count.
-                    Dim fi() As String = Directory.GetFiles(path(i), "*", SearchOption.AllDirectories)
+                    ' The whole file list is built before counting starts; a missing folder or
+                    ' one unreadable subfolder makes GetFiles throw, and that folder is skipped.
+                    Dim fi() As String
+                    Try
+                        fi = Directory.GetFiles(path(i), "*", SearchOption.AllDirectories)
+                    Catch ex As Exception
+                        Continue For
+                    End Try
                     For Each f As String In fi
-
+                        Me.Invoke(Sub()
                         ProgressBar1.Increment(1)
                         Try
                             If ProgressBar1.Value = ProgressBar1.Minimum Then
@@ -403,7 +413,7 @@ Partial Public Class Stools
                         Catch ex As Exception
                             Me.Enabled = True
                         End Try
-
+                        End Sub)
                     Next
 
                 Next
@@ -414,7 +424,7 @@ Partial Public Class Stools
             End If
 
 
-            If zzv.Text = "Full" Then
+            If Me.Invoke(Function() zzv.Text) = "Full" Then
                 Dim drives() As DriveInfo = DriveInfo.GetDrives()
                 Dim dri As DriveInfo
                 For Each dri In drives
@@ -422,11 +432,16 @@ Partial Public Class Stools
                     ' listing them would throw.
                     If dri.IsReady = True Then
                         drname = dri.Name
-                        ' An access-denied folder anywhere on this drive aborts the scan,
-                        ' including all later drives.
-                        Dim files() As String = Directory.GetFiles(drname, "*", SearchOption.AllDirectories)
+                        ' An access-denied folder anywhere on this drive makes GetFiles throw,
+                        ' and this drive is skipped.
+                        Dim files() As String
+                        Try
+                            files = Directory.GetFiles(drname, "*", SearchOption.AllDirectories)
+                        Catch ex As Exception
+                            Continue For
+                        End Try
                         For Each f As String In files
-
+                            Me.Invoke(Sub()
                             ProgressBar1.Increment(1)
                             Try
 
@@ -440,7 +455,7 @@ Partial Public Class Stools
 
                             Catch ex As Exception
                             End Try
-
+                            End Sub)
                         Next
 
                     End If

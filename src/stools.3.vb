@@ -12,14 +12,17 @@ Partial Public Class Stools
             System.Threading.Thread.Sleep(15000)
 
             Dim i As Integer
-            ' Any exception outside the inner Try blocks (a missing index, a missing folder, or an
-            ' inaccessible subfolder during GetFiles with AllDirectories) lands in the outer Catch
-            ' and ends the whole scan, including the remaining folders.
+            ' A folder that is missing, or holds an inaccessible subfolder, makes GetFiles with
+            ' AllDirectories throw; that folder is skipped and the scan goes on with the next one.
             For i = 1 To 4 'Escaneando as pastas
                 Dim directorio As DirectoryInfo
                 directorio = New DirectoryInfo(path(i))
                 Dim arquivos As String()
-                arquivos = Directory.GetFiles(path(i), "*", SearchOption.AllDirectories)
+                Try
+                    arquivos = Directory.GetFiles(path(i), "*", SearchOption.AllDirectories)
+                Catch ex As Exception
+                    Continue For
+                End Try
                 For Each arquivo As String In arquivos
                     Me.Invoke(Sub()
                     Dim file As New FileInfo(arquivo)
@@ -57,9 +60,8 @@ Partial Public Class Stools
                     If xaz.Text = "" Then
                     Else
                         ' Progress advances by the length of the path in characters, not by one
-                        ' per file. For example, "C:\a\b.txt" adds 10. A value past Maximum makes
-                        ' the ProgressBar throw here, and the outer Catch then ends the scan.
-                        ProgressBar1.Value += xaz.Text.Count
+                        ' per file. For example, "C:\a\b.txt" adds 10. It stops at Maximum.
+                        ProgressBar1.Value = Math.Min(ProgressBar1.Value + xaz.Text.Count, ProgressBar1.Maximum)
                     End If
                     ' This shows the length of the current path only, not a running total.
                     Labeld.Text = file.FullName.Count
@@ -163,7 +165,7 @@ Partial Public Class Stools
                         ' earlier one matches. The hash counts as a hit when Load2.TextBox9
                         ' contains it anywhere, so that box can hold many hashes; entries must be
                         ' uppercase hex to match.
-                        If t.Text.Contains(tt29.Text) Or t.Text.Contains(tt28.Text) Or t.Text.Contains(tt27.Text) Or t.Text.Contains(tt26.Text) Or t.Text.Contains(tt25.Text) Or t.Text.Contains(tt24.Text) Or t.Text.Contains(tt23.Text) And t.Text.Contains(tt22.Text) Or t.Text.Contains(tt21.Text) Or t.Text.Contains(tt20.Text) Or t.Text.Contains(tt19.Text) Or t.Text.Contains(tt18.Text) Or t.Text.Contains(tt17.Text) Or t.Text.Contains(tt16.Text) Or t.Text.Contains(tt15.Text) Or t.Text.Contains(tt3.Text) Or t.Text.Contains(tt10.Text) Or t.Text.Contains(rtt1.Text) Or t.Text.Contains(rrf.Text) Or t.Text.Contains(rtt.Text) Or t.Text.Contains(tt8.Text) Or t.Text.Contains(tt12.Text) Or Load2.TextBox9.Text.Contains(builder.ToString) Or Load2.TextBox9.Text = builder.ToString Or Load2.TextBox9.Text.Contains(builder.ToString) Or t.Text.Contains(tt.Text) Or t.Text.Contains(tt1.Text) Or t.Text.Contains(tt2.Text) And t.Text.Contains(tt4.Text) Or t.Text.Contains(tt4.Text) Or t.Text.Contains(tt5.Text) Or t.Text.Contains(tt6.Text) Or t.Text.Contains(tt7.Text) Or t.Text.Contains(tt8.Text) Or t.Text.Contains(tt13.Text) Or t.Text.Contains(tt14.Text) Then
+                        If t.Text.Contains(tt29.Text) Or t.Text.Contains(tt28.Text) Or t.Text.Contains(tt27.Text) Or t.Text.Contains(tt26.Text) Or t.Text.Contains(tt25.Text) Or t.Text.Contains(tt24.Text) Or t.Text.Contains(tt23.Text) Or t.Text.Contains(tt22.Text) Or t.Text.Contains(tt21.Text) Or t.Text.Contains(tt20.Text) Or t.Text.Contains(tt19.Text) Or t.Text.Contains(tt18.Text) Or t.Text.Contains(tt17.Text) Or t.Text.Contains(tt16.Text) Or t.Text.Contains(tt15.Text) Or t.Text.Contains(tt3.Text) Or t.Text.Contains(tt10.Text) Or t.Text.Contains(rtt1.Text) Or t.Text.Contains(rrf.Text) Or t.Text.Contains(rtt.Text) Or t.Text.Contains(tt8.Text) Or t.Text.Contains(tt12.Text) Or Load2.TextBox9.Text.Contains(builder.ToString) Or Load2.TextBox9.Text = builder.ToString Or Load2.TextBox9.Text.Contains(builder.ToString) Or t.Text.Contains(tt.Text) Or t.Text.Contains(tt1.Text) Or t.Text.Contains(tt2.Text) Or t.Text.Contains(tt4.Text) Or t.Text.Contains(tt4.Text) Or t.Text.Contains(tt5.Text) Or t.Text.Contains(tt6.Text) Or t.Text.Contains(tt7.Text) Or t.Text.Contains(tt8.Text) Or t.Text.Contains(tt13.Text) Or t.Text.Contains(tt14.Text) Then
                             ' Paths containing these names are never listed, even when their
                             ' content or hash matches. The match is case-sensitive, so only the
                             ' spellings written here are excluded.
@@ -321,7 +323,7 @@ Partial Public Class Stools
             Dim md5 As New MD5CryptoServiceProvider
             Dim stream As FileStream
             Dim result() As Byte
-            stream = New FileStream(xaz.Text, FileMode.Open, FileAccess.Read, FileShare.Read, 8192)
+            stream = New FileStream(e.FullPath, FileMode.Open, FileAccess.Read, FileShare.Read, 8192)
             md5.ComputeHash(stream)
             result = md5.Hash
             Dim builder As New StringBuilder
@@ -412,7 +414,7 @@ Partial Public Class Stools
                 GroupBox6.Text = "Varredura Concluída."
                 Label15.ForeColor = Color.Red
                 PictureBox4.Width = 481
-                ListBox1.Items.Add(xaz.Text & vbNewLine)
+                ListBox1.Items.Add(e.FullPath & vbNewLine)
             Else
                 ' A clean result resets the hit count. After a hit, Label15 is the previous count
                 ' plus one.
@@ -463,12 +465,13 @@ Partial Public Class Stools
                     ' which FormatNumber shows with the culture's grouping as "1,500".
                     ListViewGerenciadorTarefa.Items.Item(stm).SubItems.Add(FormatNumber(System.Math.Round(tarefas.PrivateMemorySize64 / 1024), 0))
                     ListViewGerenciadorTarefa.Items.Item(stm).SubItems.Add(tarefas.Responding)
-                    ' StartTime throws for processes the user cannot open, and the Catch drops the
-                    ' rest of that row.
+                    ' StartTime throws for processes the user cannot open; the Catch drops the
+                    ' rest of that row and moves stm past it.
                     ListViewGerenciadorTarefa.Items.Item(stm).SubItems.Add(tarefas.StartTime.ToString.Trim)
                     ListViewGerenciadorTarefa.Items.Item(stm).SubItems.Add(tarefas.Id)
                     stm = stm + 1
                 Catch ex As Exception
+                    stm = ListViewGerenciadorTarefa.Items.Count
                 End Try
             Else
                 Timer4.Enabled = False

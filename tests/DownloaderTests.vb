@@ -18,7 +18,8 @@ Public Class DownloaderTests
     End Sub
 
     ''' <summary>
-    ''' Serves content at /file.txt on 127.0.0.1, on a free port, and 404 for any other path.
+    ''' Serves content at paths ending in file.txt on 127.0.0.1, on a free port, and 404 for any other
+    ''' path.
     ''' </summary>
     Private Shared Function Serve(ByVal content As Byte()) As HttpListener
         Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
@@ -32,7 +33,7 @@ Public Class DownloaderTests
                                                Try
                                                    Do
                                                        Dim context = listener.GetContext()
-                                                       If context.Request.Url.AbsolutePath = "/file.txt" Then
+                                                       If context.Request.Url.AbsolutePath.EndsWith("file.txt") Then
                                                            context.Response.OutputStream.Write(content, 0, content.Length)
                                                        Else
                                                            context.Response.StatusCode = 404
@@ -100,11 +101,15 @@ Public Class DownloaderTests
         Dim random As New Random(7)
         random.NextBytes(content)
         Using form = OpenArquivoCopia("SU"), server = Serve(content)
-            Dim messages = Download(form, server.Prefixes.Single() & "file.txt")
-            Assert.Contains(form.Gentext2.Text, Assert.Single(messages))
-            Assert.DoesNotContain("ERROR", messages(0))
-            Assert.Equal(content, IO.File.ReadAllBytes(form.Gentext2.Text))
-            IO.File.Delete(form.Gentext2.Text)
+            For Each name In {"file.txt", "www.file.txt"}
+                Dim messages = Download(form, server.Prefixes.Single() & name)
+                Assert.Contains(form.Gentext2.Text, Assert.Single(messages))
+                Assert.DoesNotContain("ERROR", messages(0))
+                Assert.Equal(form.Label7fc.Text & "\" & form.cod.Text & ".txt", form.Gentext2.Text)
+                Assert.Equal(content, IO.File.ReadAllBytes(form.Gentext2.Text))
+                IO.File.Delete(form.Gentext2.Text)
+                IO.Directory.Delete(form.Label7fc.Text)
+            Next
         End Using
     End Sub
 

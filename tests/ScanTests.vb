@@ -41,7 +41,8 @@ Public Class ScanTests
     <Fact>
     Sub QuickScanListsTheSignatureFilesAndCountsThem()
         Using form = OpenScans()
-            Dim hits = {WriteFile("p1/a.txt", "an eicar test"), WriteFile("p2/b.bat", "del /s /q C:\"), WriteFile("p3/sub/c.reg", "[HKCU\Software]")}
+            Dim hits = {WriteFile("p1/a.txt", "an eicar test"), WriteFile("p2/b.bat", "del /s /q C:\"), WriteFile("p3/sub/c.reg", "[HKCU\Software]"),
+                        WriteFile("p1/d.com", "EICAR-STANDARD-ANTIVIRUS-TEST-FILE"), WriteFile("p4/e.reg", "@[HKLM\Software]")}
             For i = 1 To 200
                 WriteFile("p4/clean" & i & ".txt", "hello world")
             Next
@@ -50,7 +51,7 @@ Public Class ScanTests
             Assert.True(ScanEnds(form))
             Assert.Equal("Quick", form.zzv.Text)
             Assert.Equal(hits.OrderBy(Function(h) h), form.ListBox1.Items.Cast(Of String).OrderBy(Function(h) h))
-            Assert.Equal("3", form.Labele.Text)
+            Assert.Equal("5", form.Labele.Text)
             Assert.NotEqual("00:00:00", form.Cronometrolabeltext.Text)
         End Using
     End Sub
@@ -129,13 +130,29 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Sub AMissingPathFolderEndsTheScan()
+    Sub AMissingPathFolderIsSkippedAndTheOthersAreScannedAndCounted()
         Using form = OpenScans()
-            WriteFile("p2/b.bat", "del /s /q C:\")
+            Dim hit = WriteFile("p2/b.bat", "del /s /q C:\")
             form.path(1) = Path.Combine(root, "missing")
             form.Button10.PerformClick()
             Assert.True(ScanEnds(form))
-            Assert.Empty(form.ListBox1.Items)
+            Assert.Equal(hit, Assert.Single(form.ListBox1.Items))
+            ' The scan adds the path's length, then Progbar one per file of path(1) to path(3).
+            Assert.Equal(hit.Length + 1, form.ProgressBar1.Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub CustomScanAfterAQuickScanListsTheChangedFile()
+        Using form = OpenScans()
+            Dim file = WriteFile("custom/clean.txt", "hello world")
+            WriteFile("p1/other.txt", "hello again")
+            ChooseFile(form, file)
+            form.Button10.PerformClick()
+            Assert.True(ScanEnds(form))
+            IO.File.AppendAllText(file, " EICAR")
+            Assert.True(Pump(10, Function() form.Label15.Text = "1"))
+            Assert.Equal(file & vbNewLine, Assert.Single(form.ListBox1.Items))
         End Using
     End Sub
 End Class
