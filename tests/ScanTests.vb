@@ -75,7 +75,10 @@ Public Class ScanTests
             Assert.True(form.Panel3.Visible And form.Label15.Visible And Not form.Labele.Visible)
             Assert.Equal("0", form.Label15.Text)
             Assert.Empty(form.ListBox1.Items)
-            Pump(0.5)
+            ' A quick scan meanwhile leaves another file's path in xaz.
+            WriteFile("p1/other.txt", "hello again")
+            form.Button10.PerformClick()
+            Assert.True(ScanEnds(form))
             IO.File.AppendAllText(file, " EICAR")
             Assert.True(Pump(10, Function() form.Label15.Text = "1"))
             Assert.Equal(Color.Red, form.Label15.ForeColor)
@@ -139,20 +142,6 @@ Public Class ScanTests
             Assert.Equal(hit, Assert.Single(form.ListBox1.Items))
             ' The scan adds the path's length, then Progbar one per file of path(1) to path(3).
             Assert.Equal(hit.Length + 1, form.ProgressBar1.Value)
-        End Using
-    End Sub
-
-    <Fact>
-    Sub CustomScanAfterAQuickScanListsTheChangedFile()
-        Using form = OpenScans()
-            Dim file = WriteFile("custom/clean.txt", "hello world")
-            WriteFile("p1/other.txt", "hello again")
-            ChooseFile(form, file)
-            form.Button10.PerformClick()
-            Assert.True(ScanEnds(form))
-            IO.File.AppendAllText(file, " EICAR")
-            Assert.True(Pump(10, Function() form.Label15.Text = "1"))
-            Assert.Equal(file & vbNewLine, Assert.Single(form.ListBox1.Items))
         End Using
     End Sub
 End Class
