@@ -119,6 +119,8 @@ Public Class DownloaderTests
             Dim messages = Download(form, server.Prefixes.Single() & "missing.txt")
             Assert.StartsWith("ERROR:", Assert.Single(messages))
             Assert.Contains("404", messages(0))
+            IO.File.Delete(form.Gentext2.Text)
+            IO.Directory.Delete(form.Label7fc.Text)
         End Using
     End Sub
 
