@@ -381,9 +381,9 @@ Partial Public Class Stools
     Private Sub Progbar_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Progbar.DoWork
         Try
 
-            ' zzv must read exactly "Quick" or "Full"; any other text counts nothing. Controls are
-            ' read and set through Me.Invoke, on the UI thread.
-            If Me.Invoke(Function() zzv.Text) = "Quick" Then
+            ' LabelTipoVarredura must read exactly "Quick" or "Full"; any other text counts
+            ' nothing. Controls are read and set through Me.Invoke, on the UI thread.
+            If Me.Invoke(Function() LabelTipoVarredura.Text) = "Quick" Then
                 Dim i As Integer = 0
                 Dim totalF As Double = 0
 
@@ -424,7 +424,7 @@ Partial Public Class Stools
             End If
 
 
-            If Me.Invoke(Function() zzv.Text) = "Full" Then
+            If Me.Invoke(Function() LabelTipoVarredura.Text) = "Full" Then
                 Dim drives() As DriveInfo = DriveInfo.GetDrives()
                 Dim dri As DriveInfo
                 For Each dri In drives

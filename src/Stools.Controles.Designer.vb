@@ -30,7 +30,7 @@ Partial Class Stools
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Private WithEvents PictureBox4 As System.Windows.Forms.PictureBox
-    Friend WithEvents xaz As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxArquivoAtual As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
@@ -46,7 +46,7 @@ Partial Class Stools
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Labele As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents zzv As System.Windows.Forms.Label
+    Friend WithEvents LabelTipoVarredura As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label

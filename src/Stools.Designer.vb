@@ -34,7 +34,7 @@ Partial Class Stools
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.PictureBox4 = New System.Windows.Forms.PictureBox()
-        Me.xaz = New System.Windows.Forms.TextBox()
+        Me.TextBoxArquivoAtual = New System.Windows.Forms.TextBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
@@ -52,7 +52,7 @@ Partial Class Stools
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Labele = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
-        Me.zzv = New System.Windows.Forms.Label()
+        Me.LabelTipoVarredura = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -375,7 +375,7 @@ Partial Class Stools
         'GroupBox5
         '
         Me.GroupBox5.Controls.Add(Me.PictureBox4)
-        Me.GroupBox5.Controls.Add(Me.xaz)
+        Me.GroupBox5.Controls.Add(Me.TextBoxArquivoAtual)
         Me.GroupBox5.Controls.Add(Me.Label8)
         Me.GroupBox5.Controls.Add(Me.GroupBox7)
         Me.GroupBox5.Controls.Add(Me.GroupBox6)
@@ -397,17 +397,17 @@ Partial Class Stools
         Me.PictureBox4.TabIndex = 38
         Me.PictureBox4.TabStop = False
         '
-        'xaz
+        'TextBoxArquivoAtual
         '
-        Me.xaz.BackColor = System.Drawing.Color.White
-        Me.xaz.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.xaz.Location = New System.Drawing.Point(14, 261)
-        Me.xaz.Multiline = True
-        Me.xaz.Name = "xaz"
-        Me.xaz.ReadOnly = True
-        Me.xaz.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.xaz.Size = New System.Drawing.Size(490, 61)
-        Me.xaz.TabIndex = 33
+        Me.TextBoxArquivoAtual.BackColor = System.Drawing.Color.White
+        Me.TextBoxArquivoAtual.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBoxArquivoAtual.Location = New System.Drawing.Point(14, 261)
+        Me.TextBoxArquivoAtual.Multiline = True
+        Me.TextBoxArquivoAtual.Name = "TextBoxArquivoAtual"
+        Me.TextBoxArquivoAtual.ReadOnly = True
+        Me.TextBoxArquivoAtual.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBoxArquivoAtual.Size = New System.Drawing.Size(490, 61)
+        Me.TextBoxArquivoAtual.TabIndex = 33
         '
         'Label8
         '
@@ -490,7 +490,7 @@ Partial Class Stools
         Me.GroupBox6.Controls.Add(Me.Label7)
         Me.GroupBox6.Controls.Add(Me.Labele)
         Me.GroupBox6.Controls.Add(Me.Label16)
-        Me.GroupBox6.Controls.Add(Me.zzv)
+        Me.GroupBox6.Controls.Add(Me.LabelTipoVarredura)
         Me.GroupBox6.Controls.Add(Me.Label9)
         Me.GroupBox6.Controls.Add(Me.Label12)
         Me.GroupBox6.Controls.Add(Me.Label6)
@@ -610,15 +610,15 @@ Partial Class Stools
         Me.Label16.Text = "Objeto Infectado:"
         Me.Label16.Visible = False
         '
-        'zzv
+        'LabelTipoVarredura
         '
-        Me.zzv.AutoSize = True
-        Me.zzv.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.zzv.Location = New System.Drawing.Point(195, 139)
-        Me.zzv.Name = "zzv"
-        Me.zzv.Size = New System.Drawing.Size(49, 20)
-        Me.zzv.TabIndex = 9
-        Me.zzv.Text = "Quick"
+        Me.LabelTipoVarredura.AutoSize = True
+        Me.LabelTipoVarredura.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelTipoVarredura.Location = New System.Drawing.Point(195, 139)
+        Me.LabelTipoVarredura.Name = "LabelTipoVarredura"
+        Me.LabelTipoVarredura.Size = New System.Drawing.Size(49, 20)
+        Me.LabelTipoVarredura.TabIndex = 9
+        Me.LabelTipoVarredura.Text = "Quick"
         '
         'Label9
         '

@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 Partial Public Class Stools
     Inherits System.Windows.Forms.Form
 
-    Private Sub quickscan_DoWorkE(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles quickscan.DoWork
+    Private Sub quickscan_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles quickscan.DoWork
         Try
             ' This blocks the worker thread for 15 seconds before the first folder is listed.
             System.Threading.Thread.Sleep(15000)
@@ -27,21 +27,22 @@ Partial Public Class Stools
                     Me.Invoke(Sub()
                     Dim file As New FileInfo(arquivo)
                     Try
-                        xaz.Text = file.FullName
+                        TextBoxArquivoAtual.Text = file.FullName
                     Catch ex As Exception
 
                     End Try
                     Try
-                        xaz.Text = mdsc(file.FullName)
+                        TextBoxArquivoAtual.Text = CalcularMD5(file.FullName)
                     Catch ex As Exception
 
                     End Try
 
-                    ' The check sees the value mdsc left in xaz, or the full name if mdsc threw.
+                    ' The check sees the value CalcularMD5 left in TextBoxArquivoAtual, or the full
+                    ' name if CalcularMD5 threw.
                     ' PictureBox4 grows by one pixel per file only while progress is below Maximum
                     ' and that text is not empty.
-                    If ProgressBar1.Value = ProgressBar1.Maximum Or xaz.Text = "" Then
-                    ElseIf xaz.Text = "" Then
+                    If ProgressBar1.Value = ProgressBar1.Maximum Or TextBoxArquivoAtual.Text = "" Then
+                    ElseIf TextBoxArquivoAtual.Text = "" Then
 
                     Else
                         PictureBox4.Width += 1
@@ -54,14 +55,14 @@ Partial Public Class Stools
                     End If
 
 
-                    ' xaz is set back to the full path because the hash stream and ReadAllText
-                    ' below both open whatever path xaz holds.
-                    xaz.Text = file.FullName
-                    If xaz.Text = "" Then
+                    ' TextBoxArquivoAtual is set back to the full path because the hash stream and
+                    ' ReadAllText below both open whatever path it holds.
+                    TextBoxArquivoAtual.Text = file.FullName
+                    If TextBoxArquivoAtual.Text = "" Then
                     Else
                         ' Progress advances by the length of the path in characters, not by one
                         ' per file. For example, "C:\a\b.txt" adds 10. It stops at Maximum.
-                        ProgressBar1.Value = Math.Min(ProgressBar1.Value + xaz.Text.Count, ProgressBar1.Maximum)
+                        ProgressBar1.Value = Math.Min(ProgressBar1.Value + TextBoxArquivoAtual.Text.Count, ProgressBar1.Maximum)
                     End If
                     ' This shows the length of the current path only, not a running total.
                     Labeld.Text = file.FullName.Count
@@ -70,7 +71,7 @@ Partial Public Class Stools
                         Dim md5 As New MD5CryptoServiceProvider
                         Dim stream As FileStream
                         Dim result() As Byte
-                        stream = New FileStream(xaz.Text, FileMode.Open, FileAccess.Read, FileShare.Read, 8192)
+                        stream = New FileStream(TextBoxArquivoAtual.Text, FileMode.Open, FileAccess.Read, FileShare.Read, 8192)
                         md5.ComputeHash(stream)
                         result = md5.Hash
                         Dim builder As New StringBuilder
@@ -160,7 +161,7 @@ Partial Public Class Stools
                         ' The whole file is read into memory. If it is locked or unreadable, the
                         ' Catch skips it, and the hash comparison and listing for that file are
                         ' skipped too.
-                        t.Text = My.Computer.FileSystem.ReadAllText(xaz.Text)
+                        t.Text = My.Computer.FileSystem.ReadAllText(TextBoxArquivoAtual.Text)
                         ' VB's Or does not short-circuit, so every Contains runs even after an
                         ' earlier one matches. The hash counts as a hit when Load2.TextBox9
                         ' contains it anywhere, so that box can hold many hashes; entries must be
@@ -169,12 +170,12 @@ Partial Public Class Stools
                             ' Paths containing these names are never listed, even when their
                             ' content or hash matches. The match is case-sensitive, so only the
                             ' spellings written here are excluded.
-                            If xaz.Text.Contains("cnext") Or xaz.Text.Contains("CNext") Or xaz.Text.Contains("CNEXT") Or xaz.Text.Contains("atwneyt") Or xaz.Text.Contains("ATWNEYT") Or xaz.Text = "ATWNEYT" Or xaz.Text = "atwneyt" Or xaz.Text = "TOVERSY" Or xaz.Text = "toversy" Or xaz.Text.Contains("TOVERSY") Or xaz.Text.Contains("toversy") Then
+                            If TextBoxArquivoAtual.Text.Contains("cnext") Or TextBoxArquivoAtual.Text.Contains("CNext") Or TextBoxArquivoAtual.Text.Contains("CNEXT") Or TextBoxArquivoAtual.Text.Contains("atwneyt") Or TextBoxArquivoAtual.Text.Contains("ATWNEYT") Or TextBoxArquivoAtual.Text = "ATWNEYT" Or TextBoxArquivoAtual.Text = "atwneyt" Or TextBoxArquivoAtual.Text = "TOVERSY" Or TextBoxArquivoAtual.Text = "toversy" Or TextBoxArquivoAtual.Text.Contains("TOVERSY") Or TextBoxArquivoAtual.Text.Contains("toversy") Then
                             Else
                                 ' Val of an empty label is 0, so the first hit shows 1.
                                 Labele.Text = Val(Labele.Text) + Val(1)
 
-                                xaz.AppendText(file.FullName)
+                                TextBoxArquivoAtual.AppendText(file.FullName)
                                 ListBox1.Items.Add(file.FullName)
                             End If
                         End If
@@ -182,9 +183,9 @@ Partial Public Class Stools
 
                     End Try
                     Try
-                        ' This has its own Try so a failure in shsc does not undo the listing
+                        ' This has its own Try so a failure in CalcularSHA1 does not undo the listing
                         ' above.
-                        TextBox4.Text = shsc(file.FullName)
+                        TextBox4.Text = CalcularSHA1(file.FullName)
                     Catch ex As Exception
                     End Try
                     End Sub)
@@ -204,13 +205,13 @@ Partial Public Class Stools
     End Sub
     ''' <summary>
     ''' Button10 starts the quick scan and Button9 the full one: quickscan examines path(1) to
-    ''' path(4) and then hands on to Progbar, which counts by zzv.
+    ''' path(4) and then hands on to Progbar, which counts by LabelTipoVarredura.
     ''' </summary>
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click, Button9.Click
         If sender Is Button9 Then
-            zzv.Text = "Full"
+            LabelTipoVarredura.Text = "Full"
         Else
-            zzv.Text = "Quick"
+            LabelTipoVarredura.Text = "Quick"
         End If
         ProgressBar1.Value = 0
         ProgressBar1.Maximum = 999999999
@@ -249,7 +250,7 @@ Partial Public Class Stools
     ''' </summary>
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            xaz.Text = f.FileName
+            TextBoxArquivoAtual.Text = f.FileName
             Label6.Visible = False
             Labele.Visible = False
             Label16.Visible = True
@@ -286,16 +287,16 @@ Partial Public Class Stools
             End Try
         End If
     End Sub
-    Private Function mdsc(ByVal arquivo As String) As String
-        Return hashsc(New MD5CryptoServiceProvider, arquivo)
+    Private Function CalcularMD5(ByVal arquivo As String) As String
+        Return CalcularHash(New MD5CryptoServiceProvider, arquivo)
     End Function
-    Private Function shsc(ByVal arquivo As String) As String
-        Return hashsc(New SHA1CryptoServiceProvider, arquivo)
+    Private Function CalcularSHA1(ByVal arquivo As String) As String
+        Return CalcularHash(New SHA1CryptoServiceProvider, arquivo)
     End Function
     ''' <summary>
     ''' The file's hash as two uppercase hex digits per byte, like the scan's own loop.
     ''' </summary>
-    Private Function hashsc(ByVal algoritmo As HashAlgorithm, ByVal arquivo As String) As String
+    Private Function CalcularHash(ByVal algoritmo As HashAlgorithm, ByVal arquivo As String) As String
         Dim builder As New StringBuilder
         Using stream As New FileStream(arquivo, FileMode.Open, FileAccess.Read, FileShare.Read, 8192)
             For Each b As Byte In algoritmo.ComputeHash(stream)
@@ -318,8 +319,8 @@ Partial Public Class Stools
             ' With a String on the left, += converts the text to a number and adds: "5" becomes 6.
             ' Empty or non-numeric text throws, and the Catch skips the rest of this handler.
             Labelc.Text += 1
-            ' Labeld accumulates the length of the text in xaz on each event.
-            Labeld.Text += xaz.Text.Count
+            ' Labeld accumulates the length of the text in TextBoxArquivoAtual on each event.
+            Labeld.Text += TextBoxArquivoAtual.Text.Count
             Dim md5 As New MD5CryptoServiceProvider
             Dim stream As FileStream
             Dim result() As Byte

@@ -49,7 +49,7 @@ Public Class ScanTests
             form.Button10.PerformClick()
             Assert.True(form.Panel3.Visible)
             Assert.True(ScanEnds(form))
-            Assert.Equal("Quick", form.zzv.Text)
+            Assert.Equal("Quick", form.LabelTipoVarredura.Text)
             Assert.Equal(hits.OrderBy(Function(h) h), form.ListBox1.Items.Cast(Of String).OrderBy(Function(h) h))
             Assert.Equal("5", form.Labele.Text)
             Assert.NotEqual("00:00:00", form.Cronometrolabeltext.Text)
@@ -62,7 +62,7 @@ Public Class ScanTests
             Dim hit = WriteFile("p2/x.inf", "[autorun]" & vbNewLine & "open=x.exe /REBOOTOK")
             form.Button9.PerformClick()
             Assert.True(ScanEnds(form))
-            Assert.Equal("Full", form.zzv.Text)
+            Assert.Equal("Full", form.LabelTipoVarredura.Text)
             Assert.Equal(hit, Assert.Single(form.ListBox1.Items.Cast(Of String)))
         End Using
     End Sub
@@ -75,7 +75,7 @@ Public Class ScanTests
             Assert.True(form.Panel3.Visible And form.Label15.Visible And Not form.Labele.Visible)
             Assert.Equal("0", form.Label15.Text)
             Assert.Empty(form.ListBox1.Items)
-            ' A quick scan meanwhile leaves another file's path in xaz.
+            ' A quick scan meanwhile leaves another file's path in TextBoxArquivoAtual.
             WriteFile("p1/other.txt", "hello again")
             form.Button10.PerformClick()
             Assert.True(ScanEnds(form))
