@@ -6,7 +6,6 @@ Partial Public Class Stools
     Inherits System.Windows.Forms.Form
 
     Private Sub TimeFileCopy_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeFileCopy.Tick
-        Dim wclient As New System.Net.WebClient
         Dim httpclient As New System.Net.WebClient
         Dim URL As String
         Dim savepath As String
@@ -32,7 +31,7 @@ Partial Public Class Stools
                 ' raises its progress and completion events on the UI thread that started it, so
                 ' the handlers may update controls directly. The timer stops once the download has
                 ' started, so one click starts one download.
-                httpclient.DownloadFileAsync(New Uri(URL), savepath.ToString)
+                httpclient.DownloadFileAsync(New Uri(URL), savepath)
                 AddHandler httpclient.DownloadProgressChanged, AddressOf httpclient_DownloadProgressChanged
                 AddHandler httpclient.DownloadFileCompleted, AddressOf downloadconcluido
                 TimeFileCopy.Stop()
@@ -46,9 +45,8 @@ Partial Public Class Stools
             TimeFileCopy.Enabled = False
             TimeFileCopy.Stop()
             PanelGen.Visible = False
-            MsgBox("ERROR: " & ErrorToString.ToString & vbCrLf & "Por favor, tente novamente mais tarde!", MsgBoxStyle.Exclamation, Nothing)
+            MsgBox("ERROR: " & ErrorToString & vbCrLf & "Por favor, tente novamente mais tarde!", MsgBoxStyle.Exclamation, Nothing)
         End Try
-        wclient.Dispose()
 
     End Sub
     Private Sub TimerNET_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerNET.Tick
@@ -57,8 +55,8 @@ Partial Public Class Stools
     Private Sub httpclient_DownloadProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
 
         ' Shown in KB with two decimals, e.g. 1536000 bytes / 1024 = 1,500.00 KB.
-        DownBaixado.Text = "Baixado: " & FormatNumber(e.BytesReceived / 1024, 2).ToString & " KB"
-        DownTotal.Text = "Total:" & FormatNumber(e.TotalBytesToReceive / 1024, 2).ToString & " KB"
+        DownBaixado.Text = "Baixado: " & FormatNumber(e.BytesReceived / 1024, 2) & " KB"
+        DownTotal.Text = "Total:" & FormatNumber(e.TotalBytesToReceive / 1024, 2) & " KB"
         ' The bar is zeroed, then advanced by ProgressPercentage, which runs 0 to 100 and fits the
         ' bar's default range.
         ProgressCopyGen.Value = 0
@@ -312,7 +310,7 @@ Partial Public Class Stools
 
         End Try
 
-        Dim prc As New Process
+        Dim prc As Process
         ' The list is filled anew, so row x is the one Items.Add just created.
         ListViewGerenciadorTarefa.Items.Clear()
         Dim x As Integer = 0
@@ -385,7 +383,6 @@ Partial Public Class Stools
             ' nothing. Controls are read and set through Me.Invoke, on the UI thread.
             If Me.Invoke(Function() LabelTipoVarredura.Text) = "Quick" Then
                 Dim i As Integer = 0
-                Dim totalF As Double = 0
 
                 ' Only path(1) to path(3) are read, so path needs at least four entries and
                 ' path(0) is ignored.
@@ -444,8 +441,6 @@ Partial Public Class Stools
                             Me.Invoke(Sub()
                             ProgressBar1.Increment(1)
                             Try
-
-                                Dim fil As New FileInfo(f)
 
                                 If ProgressBar1.Value = ProgressBar1.Minimum Then
                                     ProgressBar1.Maximum = 999999999

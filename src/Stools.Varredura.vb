@@ -67,7 +67,7 @@ Partial Public Class Stools
                     ' This shows the length of the current path only, not a running total.
                     Labeld.Text = file.FullName.Count
                     Try
-                        Labelc.Text = Val(ProgressBar1.Value)
+                        Labelc.Text = ProgressBar1.Value
                         Dim md5 As New MD5CryptoServiceProvider
                         Dim stream As FileStream
                         Dim result() As Byte
@@ -173,7 +173,7 @@ Partial Public Class Stools
                             If TextBoxArquivoAtual.Text.Contains("cnext") Or TextBoxArquivoAtual.Text.Contains("CNext") Or TextBoxArquivoAtual.Text.Contains("CNEXT") Or TextBoxArquivoAtual.Text.Contains("atwneyt") Or TextBoxArquivoAtual.Text.Contains("ATWNEYT") Or TextBoxArquivoAtual.Text = "ATWNEYT" Or TextBoxArquivoAtual.Text = "atwneyt" Or TextBoxArquivoAtual.Text = "TOVERSY" Or TextBoxArquivoAtual.Text = "toversy" Or TextBoxArquivoAtual.Text.Contains("TOVERSY") Or TextBoxArquivoAtual.Text.Contains("toversy") Then
                             Else
                                 ' Val of an empty label is 0, so the first hit shows 1.
-                                Labele.Text = Val(Labele.Text) + Val(1)
+                                Labele.Text = Val(Labele.Text) + 1
 
                                 TextBoxArquivoAtual.AppendText(file.FullName)
                                 ListBox1.Items.Add(file.FullName)
@@ -454,7 +454,7 @@ Partial Public Class Stools
     ''' enables it again.
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
-        Dim tarefas As New Process
+        Dim tarefas As Process
         ' stm assumes the list was empty when this tick began, so row stm is the one Items.Add
         ' just created.
         Dim stm As Integer = 0
