@@ -4,7 +4,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Drives the real form: opens it as the start does, pumps its messages, and answers the modal
-''' dialogs and message boxes that its jobs open.
+''' dialogs and message boxes that it opens.
 ''' </summary>
 Module Helpers
     ''' <summary>
